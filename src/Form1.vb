@@ -1952,9 +1952,9 @@ Public Class Form1
         ' DayOfWeek converts to its .NET number here, from Sunday = 0 to Saturday = 6.
         Select Case Date.Today.DayOfWeek 'Determine the days of the week in Spanish
             Case 1
-                nameofday = "LUM "
+                nameofday = "LUN "
             Case Is = 2
-                nameofday = "MAE "
+                nameofday = "MAR "
             Case Is = 3
                 nameofday = "MIE "
             Case Is = 4
