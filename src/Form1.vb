@@ -1949,21 +1949,20 @@ Public Class Form1
 
         End If
 
-        ' DayOfWeek converts to its .NET number here, from Sunday = 0 to Saturday = 6.
         Select Case Date.Today.DayOfWeek 'Determine the days of the week in Spanish
-            Case 1
+            Case DayOfWeek.Monday
                 nameofday = "LUN "
-            Case Is = 2
+            Case DayOfWeek.Tuesday
                 nameofday = "MAR "
-            Case Is = 3
+            Case DayOfWeek.Wednesday
                 nameofday = "MIE "
-            Case Is = 4
+            Case DayOfWeek.Thursday
                 nameofday = "JUE "
-            Case Is = 5
+            Case DayOfWeek.Friday
                 nameofday = "VIE "
-            Case Is = 6
+            Case DayOfWeek.Saturday
                 nameofday = "SAB "
-            Case Is = 0
+            Case DayOfWeek.Sunday
                 nameofday = "DOM "
             Case Else
                 nameofday = ""
